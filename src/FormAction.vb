@@ -124,8 +124,8 @@ Partial Public Class FormAction
     Private Sub CurrentLevelText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CurrentLevelText.TextChanged
         ' The level is 1-based and the lists are 0-based, so level 1 reads item 0. Up and Down
         ' keep the level within 1 to 20.
-        LabelSmallBlind.Text = DataUnit.BlindsSmall.Item(DataUnit.CurrentLevel - 1)
-        LabelLargeBlind.Text = DataUnit.BlindsBig.Item(DataUnit.CurrentLevel - 1)
+        LabelSmallBlind.Text = DataUnit.BlindsSmall(DataUnit.CurrentLevel - 1)
+        LabelLargeBlind.Text = DataUnit.BlindsBig(DataUnit.CurrentLevel - 1)
     End Sub
 
     Private Sub FormAction_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint

@@ -1,0 +1,102 @@
+Imports System.ComponentModel
+
+''' <summary>
+''' J7 blinds, J8 chips and J9 payout screens.
+''' </summary>
+Public Class ScreenTests
+
+    Private Shared Sub ShowsAfterViewMenu(Of T As Form)(ByVal screen As Form, ByVal item As String)
+        screen.Show()
+        Fire(screen, item)
+        Assert.True(screen.IsDisposed)
+        Application.OpenForms.OfType(Of T)().Single().Dispose()
+    End Sub
+
+    <Fact>
+    Sub BlindsScreenStoresTheLevelsAndResetsTheClock()
+        Dim blinds As New FormBlinds
+        For n = 1 To 20
+            Find(Of NumericUpDown)(blinds, "UDSmallBlind" & n).Value = 10 * n
+            Find(Of NumericUpDown)(blinds, "UDBigBlind" & n).Value = 20 * n
+        Next
+        Fire(blinds, "UDBlind_Validating", New CancelEventArgs())
+        For i = 0 To 19
+            Assert.Equal({10 * (i + 1), 20 * (i + 1)}, {BlindsSmall(i), BlindsBig(i)})
+        Next
+
+        BlindsSmall(4) = 55 : BlindsBig(19) = 99
+        BlindTime = 30
+        Fire(blinds, "FormBlinds_Paint")
+        Assert.Equal({55D, 99D, 30D}, {Find(Of NumericUpDown)(blinds, "UDSmallBlind5").Value, Find(Of NumericUpDown)(blinds, "UDBigBlind20").Value, blinds.UpDownBlindTime.Value})
+
+        Main.Timer1.Enabled = True
+        blinds.UpDownBlindTime.Value = 7
+        Fire(blinds, "UpDownBlindTime_Validating", New CancelEventArgs())
+        Assert.Equal(7, BlindTime)
+        Assert.False(Main.Timer1.Enabled)
+        Assert.Equal(TimeSpan.FromMinutes(7), Main.TimePeriod)
+        Assert.Equal("7:00", Main.timertext)
+
+        ResourceModule.GetScreenRatios()
+        Fire(blinds, "FormBlinds_Load")
+        Assert.Equal(CInt(220 * Screen_Height_Ratio), blinds.VScrollBarBlinds.Maximum)
+        blinds.VScrollBarBlinds.Value = 10
+        Assert.Equal(-20, blinds.PanelBlindsScroll.Top)
+
+        ShowsAfterViewMenu(Of FormChips)(blinds, "MenuItem3_Click")
+    End Sub
+
+    <Fact>
+    Sub ChipsScreenTotalsEachRowAndStoresTheValues()
+        Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
+        Dim chips As New FormChips
+        For n = 1 To 5
+            Find(Of NumericUpDown)(chips, "ChipValUpDown" & n).Value = n
+            Find(Of NumericUpDown)(chips, "ChipQUpDown" & n).Value = 10 * n
+        Next
+        Assert.Equal({"10", "40", "90", "160", "250"}, Enumerable.Range(1, 5).Select(Function(n) Find(Of TextBox)(chips, "TextChipTotal" & n).Text))
+        Assert.Equal("Grand Total = 550", chips.LabelGrandTotal.Text)
+
+        Fire(chips, "ChipUpDown_Validating", New CancelEventArgs())
+        Assert.Equal({1, 10, 2, 20, 3, 30, 4, 40, 5, 50}, {Chip1Value, Chip1Amount, Chip2Value, Chip2Amount, Chip3Value, Chip3Amount, Chip4Value, Chip4Amount, Chip5Value, Chip5Amount})
+
+        Chip3Amount = 7
+        Dim designed = chips.PicChip5.Image
+        Fire(chips, "FormChips_Paint")
+        Assert.Equal(7D, chips.ChipQUpDown3.Value)
+        Assert.Equal("Grand Total = 481", chips.LabelGrandTotal.Text)
+        Assert.NotSame(designed, chips.PicChip5.Image)
+
+        ShowsAfterViewMenu(Of FormPayout)(chips, "MenuItem4_Click")
+    End Sub
+
+    <Fact>
+    Sub PayoutScreenSharesThePoolAndColoursTheTotal()
+        Dim payout As New FormPayout
+        Dim places = Enumerable.Range(1, 10).Select(Function(n) Find(Of NumericUpDown)(payout, "PrizePercentUpDown" & n)).ToArray()
+        payout.PrizePoolScroll.Value = 1000
+        places(0).Value = 50 : places(1).Value = 30 : places(2).Value = 20
+        Assert.Equal({"$1000", "$1000", "% = $500", "% = $300", "% = $200", "% = $0"},
+                     {payout.LabelPrizePool.Text, payout.LabelTotalPayout.Text, payout.LabelPrize1.Text, payout.LabelPrize2.Text, payout.LabelPrize3.Text, payout.LabelPrize10.Text})
+        Assert.Equal(Color.LightGreen, payout.LabelTotalPayout.BackColor)
+        Assert.Equal(1000, PrizePool)
+        places(9).Value = 5
+        Assert.Equal("$1050", payout.LabelTotalPayout.Text)
+        Assert.Equal(Color.Red, payout.LabelTotalPayout.BackColor)
+        places(0).Value = 40
+        Assert.Equal(Color.White, payout.LabelTotalPayout.BackColor)
+
+        For n = 1 To 10
+            places(n - 1).Value = n
+            Fire(payout, "PrizePercentUpDown" & n & "_Validating", New CancelEventArgs())
+        Next
+        Assert.Equal(Enumerable.Range(1, 10), Prize)
+
+        Prize(6) = 70 : PrizePool = 250 : CurrentLevel = 1
+        Fire(payout, "FormPayout_Paint")
+        Assert.Equal({70D, 250}, {places(6).Value, payout.PrizePoolScroll.Value})
+
+        ShowsAfterViewMenu(Of FormAction)(payout, "MenuItem2_Click")
+    End Sub
+
+End Class
