@@ -10,7 +10,7 @@ mkdir -p "$app" "$docs"
 # The program turns the temp file into Default_Tournament.tmt only when that is missing.
 cp "$here/src/Data/TempDefault_Tournament.tmt" "$app/"
 cp -n "$here"/src/Data/*.wav "$here"/src/Data/*.jpg "$docs/"
-export MONO_IOMAP=all
+export MONO_IOMAP=all FONTCONFIG_FILE="$here/src/fonts.conf"
 if [ ! -e /proc/asound/cards ] || grep -q "no soundcards" /proc/asound/cards; then
     export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$here/stubs/alsa-null.conf"
 fi

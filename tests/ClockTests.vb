@@ -40,13 +40,13 @@ Public Class ClockTests
         Chip1Value = 5 : Chip5Value = 500
         Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
         Dim action As New FormAction
-        action.Show()
         Dim designed = action.ChipPiece1.BackgroundImage
         Fire(action, "FormAction_Paint")
         Assert.Equal({"12:34", "Blind Level: 3", "75", "150", " 5", " 500"},
                      {action.Label1.Text, action.CurrentLevelText.Text, action.LabelSmallBlind.Text, action.LabelLargeBlind.Text, action.ChipPiece1.Text, action.ChipPiece5.Text})
         Assert.NotSame(designed, action.ChipPiece1.BackgroundImage)
 
+        action.Show()
         Fire(action, "MenuItem5_Click")
         Assert.True(action.IsDisposed)
         Dim payout = Application.OpenForms.OfType(Of FormPayout)().Single()

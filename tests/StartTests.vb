@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports System.Reflection
 
 ''' <summary>
 ''' J1 start, J2 register and J4 save on exit: FormMain and the system settings file.
@@ -16,6 +17,9 @@ Public Class StartTests
         File.Copy(Shipped("TempDefault_Tournament.tmt"), TempDefault_INI_File)
         DataUnit.UserName = Nothing
         DataUnit.ProductKey = Nothing
+        Dim app = Big_Slick_Mobile.My.MyProject.Application
+        app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+        Assert.Same(Main, app.GetType().GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app))
 
         Fire(Main, "FormMain_Load")
 
