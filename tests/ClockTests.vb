@@ -7,7 +7,7 @@ Public Class ClockTests
 
     <Fact>
     Sub ActionScreenStartsStopsAndResetsTheClock()
-        BlindTime = 20
+        BlindTime = 20 : CurrentLevel = 1
         Main.Timer1.Enabled = False
         Main.TimePeriod = TimeSpan.FromMinutes(20)
         Dim action As New FormAction
@@ -58,8 +58,8 @@ Public Class ClockTests
         For i = 0 To 19
             BlindsSmall(i) = 10 * (i + 1) : BlindsBig(i) = 20 * (i + 1)
         Next
-        Dim action As New FormAction
         CurrentLevel = 19
+        Dim action As New FormAction
         Fire(action, "ButtonBlindUp_Click")
         Fire(action, "ButtonBlindUp_Click")
         Assert.Equal(20, CurrentLevel)
