@@ -46,11 +46,7 @@ Public Class ClockTests
                      {action.Label1.Text, action.CurrentLevelText.Text, action.LabelSmallBlind.Text, action.LabelLargeBlind.Text, action.ChipPiece1.Text, action.ChipPiece5.Text})
         Assert.NotSame(designed, action.ChipPiece1.BackgroundImage)
 
-        action.Show()
-        Fire(action, "MenuItem5_Click")
-        Assert.True(action.IsDisposed)
-        Dim payout = Application.OpenForms.OfType(Of FormPayout)().Single()
-        payout.Dispose()
+        ShowsAfterViewMenu(Of FormPayout)(action, "MenuItem5_Click")
     End Sub
 
     <Fact>

@@ -56,6 +56,16 @@ Module Helpers
         box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Picks item of a screen's View menu: the screen closes and a T opens (then closed here).
+    ''' </summary>
+    Sub ShowsAfterViewMenu(Of T As Form)(ByVal screen As Form, ByVal item As String)
+        screen.Show()
+        Fire(screen, item)
+        Assert.True(screen.IsDisposed)
+        Application.OpenForms.OfType(Of T)().Single().Dispose()
+    End Sub
+
     Function Shipped(ByVal name As String) As String
         Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/Data", name))
     End Function

@@ -5,13 +5,6 @@ Imports System.ComponentModel
 ''' </summary>
 Public Class ScreenTests
 
-    Private Shared Sub ShowsAfterViewMenu(Of T As Form)(ByVal screen As Form, ByVal item As String)
-        screen.Show()
-        Fire(screen, item)
-        Assert.True(screen.IsDisposed)
-        Application.OpenForms.OfType(Of T)().Single().Dispose()
-    End Sub
-
     <Fact>
     Sub BlindsScreenStoresTheLevelsAndResetsTheClock()
         Dim blinds As New FormBlinds
