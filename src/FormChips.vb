@@ -100,7 +100,7 @@ Public Class FormChips
 
     Private Sub ButtonChangeChip1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonChangeChip1.Click
         ' Set again before each dialog so every chip row opens in the same folder.
-        OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
+        OpenFileDialog1.InitialDirectory = "/My Documents/Big Slick/"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ' The path is stored before the image is loaded; the next repaint builds the picture
             ' from DataUnit again.
@@ -110,7 +110,7 @@ Public Class FormChips
     End Sub
 
     Private Sub ButtonChangeChip2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonChangeChip2.Click
-        OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
+        OpenFileDialog1.InitialDirectory = "/My Documents/Big Slick/"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             DataUnit.Chip2Pic = OpenFileDialog1.FileName
             PicChip2.Image = New Bitmap(OpenFileDialog1.FileName)
@@ -118,7 +118,7 @@ Public Class FormChips
     End Sub
 
     Private Sub ButtonChangeChip3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonChangeChip3.Click
-        OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
+        OpenFileDialog1.InitialDirectory = "/My Documents/Big Slick/"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             DataUnit.Chip3Pic = OpenFileDialog1.FileName
             PicChip3.Image = New Bitmap(OpenFileDialog1.FileName)
@@ -126,7 +126,7 @@ Public Class FormChips
     End Sub
 
     Private Sub ButtonChangeChip4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonChangeChip4.Click
-        OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
+        OpenFileDialog1.InitialDirectory = "/My Documents/Big Slick/"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             DataUnit.Chip4Pic = OpenFileDialog1.FileName
             PicChip4.Image = New Bitmap(OpenFileDialog1.FileName)
@@ -134,7 +134,7 @@ Public Class FormChips
     End Sub
 
     Private Sub ButtonChangeChip5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonChangeChip5.Click
-        OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
+        OpenFileDialog1.InitialDirectory = "/My Documents/Big Slick/"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             DataUnit.Chip5Pic = OpenFileDialog1.FileName
             PicChip5.Image = New Bitmap(OpenFileDialog1.FileName)

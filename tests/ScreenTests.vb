@@ -64,6 +64,29 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Sub ChangeChipShowsAPicturePickedInTheDialogsOwnFolder()
+        Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
+        Using picture As New Bitmap(30, 20)
+            picture.Save("/My Documents/Big Slick/chipX.jpg", Imaging.ImageFormat.Jpeg)
+        End Using
+        Using chips As New FormChips
+            chips.Show()
+            Answering(AddressOf chips.ButtonChangeChip1.PerformClick,
+                      Sub(dialog)
+                          ' Mono's dialog draws the folder's thumbnails from a thread of its own: let them in first.
+                          Dim looked = Date.Now.AddSeconds(1)
+                          Do : Application.DoEvents() : Threading.Thread.Sleep(20) : Loop Until Date.Now > looked
+                          dialog.Controls.OfType(Of ComboBox)().Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = "chipX.jpg"
+                          Press(dialog, "Open")
+                      End Sub)
+            Assert.Equal("/My Documents/Big Slick/chipX.jpg", Chip1Pic)
+            Assert.Equal(New Size(30, 20), chips.PicChip1.Image.Size)
+            Fire(chips, "FormChips_Paint")
+            Assert.Equal(New Size(30, 20), chips.PicChip1.Image.Size)
+        End Using
+    End Sub
+
+    <Fact>
     Sub PayoutScreenSharesThePoolAndColoursTheTotal()
         Dim payout As New FormPayout
         Dim places = Enumerable.Range(1, 10).Select(Function(n) Find(Of NumericUpDown)(payout, "PrizePercentUpDown" & n)).ToArray()
