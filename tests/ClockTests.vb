@@ -38,7 +38,7 @@ Public Class ClockTests
         CurrentLevel = 3
         BlindsSmall(2) = 75 : BlindsBig(2) = 150
         Chip1Value = 5 : Chip5Value = 500
-        Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
+        ShippedChipPictures()
         Dim action As New FormAction
         Dim designed = action.ChipPiece1.BackgroundImage
         Fire(action, "FormAction_Paint")

@@ -66,6 +66,13 @@ Module Helpers
         Application.OpenForms.OfType(Of T)().Single().Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Points the five chip rows at a shipped picture, so the screens that draw them can load it.
+    ''' </summary>
+    Sub ShippedChipPictures()
+        Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
+    End Sub
+
     Function Shipped(ByVal name As String) As String
         Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/Data", name))
     End Function

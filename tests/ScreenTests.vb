@@ -41,7 +41,7 @@ Public Class ScreenTests
 
     <Fact>
     Sub ChipsScreenTotalsEachRowAndStoresTheValues()
-        Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
+        ShippedChipPictures()
         Dim chips As New FormChips
         For n = 1 To 5
             Find(Of NumericUpDown)(chips, "ChipValUpDown" & n).Value = n
@@ -65,7 +65,7 @@ Public Class ScreenTests
 
     <Fact>
     Sub ChangeChipShowsAPicturePickedInTheDialogsOwnFolder()
-        Chip1Pic = Shipped("White_chipsm.jpg") : Chip2Pic = Chip1Pic : Chip3Pic = Chip1Pic : Chip4Pic = Chip1Pic : Chip5Pic = Chip1Pic
+        ShippedChipPictures()
         Using picture As New Bitmap(30, 20)
             picture.Save("/My Documents/Big Slick/chipX.jpg", Imaging.ImageFormat.Jpeg)
         End Using
