@@ -47,9 +47,9 @@ Partial Public Class FormAction
 
             ' Single-digit seconds get a leading zero, so 12 minutes 7 seconds shows "12:07".
             If FormMain.TimePeriod.Seconds.ToString.Length = 1 Then
-                Label1.Text = FormMain.TimePeriod.Minutes.ToString & ":0" & FormMain.TimePeriod.Seconds.ToString
+                Label1.Text = Fix(FormMain.TimePeriod.TotalMinutes).ToString & ":0" & FormMain.TimePeriod.Seconds.ToString
             Else
-                Label1.Text = FormMain.TimePeriod.Minutes.ToString & ":" & FormMain.TimePeriod.Seconds.ToString
+                Label1.Text = Fix(FormMain.TimePeriod.TotalMinutes).ToString & ":" & FormMain.TimePeriod.Seconds.ToString
             End If
         End If
     End Sub
@@ -131,11 +131,14 @@ Partial Public Class FormAction
     Private Sub FormAction_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Label1.Text = FormMain.timertext
         CurrentLevelText.Text = "Blind Level: " & DataUnit.CurrentLevel.ToString()
+        ' The pictures replaced are released, so repaints do not pile up bitmaps and file handles.
+        Dim replaced() As Image = {ChipPiece1.BackgroundImage, ChipPiece2.BackgroundImage, ChipPiece3.BackgroundImage, ChipPiece4.BackgroundImage, ChipPiece5.BackgroundImage}
         ChipPiece1.BackgroundImage = New Bitmap(DataUnit.Chip1Pic)
         ChipPiece2.BackgroundImage = New Bitmap(DataUnit.Chip2Pic)
         ChipPiece3.BackgroundImage = New Bitmap(DataUnit.Chip3Pic)
         ChipPiece4.BackgroundImage = New Bitmap(DataUnit.Chip4Pic)
         ChipPiece5.BackgroundImage = New Bitmap(DataUnit.Chip5Pic)
+        For Each picture As Image In replaced : picture.Dispose() : Next
         ChipPiece1.Text = " " & DataUnit.Chip1Value
         ChipPiece2.Text = " " & DataUnit.Chip2Value
         ChipPiece3.Text = " " & DataUnit.Chip3Value

@@ -194,7 +194,7 @@ Partial Class FormBlinds
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.Filter = "Wave Files|*.wav"
-        Me.OpenFileDialog1.InitialDirectory = """\My Documents\Big Slick\"""
+        Me.OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
         '
         'GroupBox1
         '

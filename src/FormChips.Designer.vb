@@ -504,7 +504,7 @@ Partial Class FormChips
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.Filter = "JPG Files|*.jpg"
-        Me.OpenFileDialog1.InitialDirectory = """\My Documents\Big Slick\"""
+        Me.OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
         '
         'FormChips
         '

@@ -201,9 +201,9 @@ Public Class FormMain
         ' a 15-minute level started 14:20 ago shows 0:40.
         Dim ts As TimeSpan = TimePeriod + startTime.Subtract(Date.Now)
         If (ts.Seconds.ToString.Length = 1) Then
-            timertext = ts.Minutes.ToString & ":0" & ts.Seconds.ToString
+            timertext = Fix(ts.TotalMinutes).ToString & ":0" & ts.Seconds.ToString
         Else
-            timertext = ts.Minutes.ToString & ":" & ts.Seconds.ToString
+            timertext = Fix(ts.TotalMinutes).ToString & ":" & ts.Seconds.ToString
         End If
 
         ' The sound fires only on a tick inside that exact second, and the Playing check stops a
@@ -213,7 +213,7 @@ Public Class FormMain
             player.Play(soundStream)
         End If
 
-        If timertext = "0:00" And player.Playing = False Then
+        If ts.TotalSeconds < 1 And player.Playing = False Then
             Timer1.Enabled = False
             TimePeriod = TimePeriod + startTime.Subtract(Date.Now)
             Dim soundStream As Stream = File.OpenRead(BlindSound)

@@ -73,45 +73,45 @@ Public Class FormPayout
     End Sub
 
     ''' <summary>
-    ''' Place N is kept at DataUnit.Prize(N - 1).
+    ''' Place N is kept at DataUnit.Prize(N - 1), stored on every change so a repaint shows it.
     ''' </summary>
-    Private Sub PrizePercentUpDown10_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown10.Validating
+    Private Sub PrizePercentUpDown10_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown10.Validating, PrizePercentUpDown10.ValueChanged
         DataUnit.Prize(9) = Me.PrizePercentUpDown10.Value
     End Sub
 
-    Private Sub PrizePercentUpDown9_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown9.Validating
+    Private Sub PrizePercentUpDown9_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown9.Validating, PrizePercentUpDown9.ValueChanged
         DataUnit.Prize(8) = Me.PrizePercentUpDown9.Value
     End Sub
 
-    Private Sub PrizePercentUpDown8_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown8.Validating
+    Private Sub PrizePercentUpDown8_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown8.Validating, PrizePercentUpDown8.ValueChanged
         DataUnit.Prize(7) = Me.PrizePercentUpDown8.Value
     End Sub
 
-    Private Sub PrizePercentUpDown7_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown7.Validating
+    Private Sub PrizePercentUpDown7_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown7.Validating, PrizePercentUpDown7.ValueChanged
         DataUnit.Prize(6) = Me.PrizePercentUpDown7.Value
     End Sub
 
-    Private Sub PrizePercentUpDown6_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown6.Validating
+    Private Sub PrizePercentUpDown6_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown6.Validating, PrizePercentUpDown6.ValueChanged
         DataUnit.Prize(5) = Me.PrizePercentUpDown6.Value
     End Sub
 
-    Private Sub PrizePercentUpDown5_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown5.Validating
+    Private Sub PrizePercentUpDown5_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown5.Validating, PrizePercentUpDown5.ValueChanged
         DataUnit.Prize(4) = Me.PrizePercentUpDown5.Value
     End Sub
 
-    Private Sub PrizePercentUpDown4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown4.Validating
+    Private Sub PrizePercentUpDown4_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown4.Validating, PrizePercentUpDown4.ValueChanged
         DataUnit.Prize(3) = Me.PrizePercentUpDown4.Value
     End Sub
 
-    Private Sub PrizePercentUpDown3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown3.Validating
+    Private Sub PrizePercentUpDown3_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown3.Validating, PrizePercentUpDown3.ValueChanged
         DataUnit.Prize(2) = Me.PrizePercentUpDown3.Value
     End Sub
 
-    Private Sub PrizePercentUpDown2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown2.Validating
+    Private Sub PrizePercentUpDown2_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown2.Validating, PrizePercentUpDown2.ValueChanged
         DataUnit.Prize(1) = Me.PrizePercentUpDown2.Value
     End Sub
 
-    Private Sub PrizePercentUpDown1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrizePercentUpDown1.Validating
+    Private Sub PrizePercentUpDown1_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePercentUpDown1.Validating, PrizePercentUpDown1.ValueChanged
         DataUnit.Prize(0) = Me.PrizePercentUpDown1.Value
     End Sub
 
@@ -125,8 +125,7 @@ Public Class FormPayout
     ''' </summary>
     Private Sub Prizes_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrizePoolScroll.ValueChanged, PrizePercentUpDown10.ValueChanged, PrizePercentUpDown9.ValueChanged, PrizePercentUpDown8.ValueChanged, PrizePercentUpDown7.ValueChanged, PrizePercentUpDown6.ValueChanged, PrizePercentUpDown5.ValueChanged, PrizePercentUpDown4.ValueChanged, PrizePercentUpDown3.ValueChanged, PrizePercentUpDown2.ValueChanged, PrizePercentUpDown1.ValueChanged
         calculatePayouts()
-        ' The pool is stored on every change, while percentages are stored only when their control
-        ' validates.
+        ' The pool is stored on every change, as each percentage is by its own handler above.
         DataUnit.PrizePool = Me.PrizePoolScroll.Value
     End Sub
 End Class

@@ -106,7 +106,7 @@ Partial Class LoadSave
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.Filter = "Tournament Files|*.tmt"
-        Me.OpenFileDialog1.InitialDirectory = """\My Documents\Big Slick\"""
+        Me.OpenFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
         '
         'SaveFileDialog1
         '

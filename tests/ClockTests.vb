@@ -45,6 +45,7 @@ Public Class ClockTests
         Assert.Equal({"12:34", "Blind Level: 3", "75", "150", " 5", " 500"},
                      {action.Label1.Text, action.CurrentLevelText.Text, action.LabelSmallBlind.Text, action.LabelLargeBlind.Text, action.ChipPiece1.Text, action.ChipPiece5.Text})
         Assert.NotSame(designed, action.ChipPiece1.BackgroundImage)
+        Assert.Throws(Of ArgumentException)(Function() designed.Width)
 
         ShowsAfterViewMenu(Of FormPayout)(action, "MenuItem5_Click")
     End Sub
@@ -108,6 +109,10 @@ Public Class ClockTests
         Assert.Equal(TimeSpan.FromMinutes(15), Main.TimePeriod)
         Assert.InRange(Main.startTime, Date.Now.AddSeconds(-1), Date.Now)
         Assert.True(Main.Timer1.Enabled)
+
+        Assert.False(Tick(3600.5))
+        Assert.Equal("60:00", Main.timertext)
+        Assert.Equal(6, CurrentLevel)
 
         CurrentLevel = 20
         Assert.True(Tick(0.5))

@@ -59,6 +59,11 @@ Public Class ScreenTests
         Assert.Equal(7D, chips.ChipQUpDown3.Value)
         Assert.Equal("Grand Total = 481", chips.LabelGrandTotal.Text)
         Assert.NotSame(designed, chips.PicChip5.Image)
+        Assert.Throws(Of ArgumentException)(Function() designed.Width)
+        chips.Show()
+        chips.ChipQUpDown2.Value = 9
+        Fire(chips, "FormChips_Paint")
+        Assert.Equal(9D, chips.ChipQUpDown2.Value)
 
         ShowsAfterViewMenu(Of FormPayout)(chips, "MenuItem4_Click")
     End Sub
@@ -69,20 +74,26 @@ Public Class ScreenTests
         Using picture As New Bitmap(30, 20)
             picture.Save("/My Documents/Big Slick/chipX.jpg", Imaging.ImageFormat.Jpeg)
         End Using
+        File.WriteAllText("/My Documents/Big Slick/notes.jpg", "not a picture")
         Using chips As New FormChips
             chips.Show()
-            Answering(AddressOf chips.ButtonChangeChip1.PerformClick,
+            Dim pick = Sub(name As String) Answering(AddressOf chips.ButtonChangeChip1.PerformClick,
                       Sub(dialog)
                           ' Mono's dialog draws the folder's thumbnails from a thread of its own: let them in first.
                           Dim looked = Date.Now.AddSeconds(1)
                           Do : Application.DoEvents() : Threading.Thread.Sleep(20) : Loop Until Date.Now > looked
-                          dialog.Controls.OfType(Of ComboBox)().Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = "chipX.jpg"
+                          dialog.Controls.OfType(Of ComboBox)().Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = name
                           Press(dialog, "Open")
                       End Sub)
+            pick("chipX.jpg")
             Assert.Equal("/My Documents/Big Slick/chipX.jpg", Chip1Pic)
             Assert.Equal(New Size(30, 20), chips.PicChip1.Image.Size)
             Fire(chips, "FormChips_Paint")
             Assert.Equal(New Size(30, 20), chips.PicChip1.Image.Size)
+
+            Assert.ThrowsAny(Of Exception)(Sub() pick("notes.jpg"))
+            Assert.Equal("/My Documents/Big Slick/chipX.jpg", Chip1Pic)
+            Fire(chips, "FormChips_Paint")
         End Using
     End Sub
 
@@ -108,9 +119,10 @@ Public Class ScreenTests
         Next
         Assert.Equal(Enumerable.Range(1, 10), Prize)
 
+        places(3).Value = 9
         Prize(6) = 70 : PrizePool = 250 : CurrentLevel = 1
         Fire(payout, "FormPayout_Paint")
-        Assert.Equal({70D, 250}, {places(6).Value, payout.PrizePoolScroll.Value})
+        Assert.Equal({70D, 9D, 250}, {places(6).Value, places(3).Value, payout.PrizePoolScroll.Value})
 
         ShowsAfterViewMenu(Of FormAction)(payout, "MenuItem2_Click")
     End Sub
