@@ -54,50 +54,50 @@ Public Class FormBlinds
     ''' lies outside the control's range: 1 to 100 for the duration, 0 to 99999 for the blinds.
     ''' </summary>
     Private Sub FormBlinds_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        UpDownBlindTime.Value = blindtime
+        UpDownBlindTime.Value = BlindTime
         TextBoxWarningSound.Text = WarningSound
         TextBoxBlindSound.Text = BlindSound
-        UDSmallBlind1.Value = blindssmall(0)
-        UDSmallBlind2.Value = blindssmall(1)
-        UDSmallBlind3.Value = blindssmall(2)
-        UDSmallBlind4.Value = blindssmall(3)
-        UDSmallBlind5.Value = blindssmall(4)
-        UDSmallBlind6.Value = blindssmall(5)
-        UDSmallBlind7.Value = blindssmall(6)
-        UDSmallBlind8.Value = blindssmall(7)
-        UDSmallBlind9.Value = blindssmall(8)
-        UDSmallBlind10.Value = blindssmall(9)
-        UDSmallBlind11.Value = blindssmall(10)
-        UDSmallBlind12.Value = blindssmall(11)
-        UDSmallBlind13.Value = blindssmall(12)
-        UDSmallBlind14.Value = blindssmall(13)
-        UDSmallBlind15.Value = blindssmall(14)
-        UDSmallBlind16.Value = blindssmall(15)
-        UDSmallBlind17.Value = blindssmall(16)
-        UDSmallBlind18.Value = blindssmall(17)
-        UDSmallBlind19.Value = blindssmall(18)
-        UDSmallBlind20.Value = blindssmall(19)
+        UDSmallBlind1.Value = BlindsSmall(0)
+        UDSmallBlind2.Value = BlindsSmall(1)
+        UDSmallBlind3.Value = BlindsSmall(2)
+        UDSmallBlind4.Value = BlindsSmall(3)
+        UDSmallBlind5.Value = BlindsSmall(4)
+        UDSmallBlind6.Value = BlindsSmall(5)
+        UDSmallBlind7.Value = BlindsSmall(6)
+        UDSmallBlind8.Value = BlindsSmall(7)
+        UDSmallBlind9.Value = BlindsSmall(8)
+        UDSmallBlind10.Value = BlindsSmall(9)
+        UDSmallBlind11.Value = BlindsSmall(10)
+        UDSmallBlind12.Value = BlindsSmall(11)
+        UDSmallBlind13.Value = BlindsSmall(12)
+        UDSmallBlind14.Value = BlindsSmall(13)
+        UDSmallBlind15.Value = BlindsSmall(14)
+        UDSmallBlind16.Value = BlindsSmall(15)
+        UDSmallBlind17.Value = BlindsSmall(16)
+        UDSmallBlind18.Value = BlindsSmall(17)
+        UDSmallBlind19.Value = BlindsSmall(18)
+        UDSmallBlind20.Value = BlindsSmall(19)
 
-        UDBigBlind1.Value = blindsbig(0)
-        UDBigBlind2.Value = blindsbig(1)
-        UDBigBlind3.Value = blindsbig(2)
-        UDBigBlind4.Value = blindsbig(3)
-        UDBigBlind5.Value = blindsbig(4)
-        UDBigBlind6.Value = blindsbig(5)
-        UDBigBlind7.Value = blindsbig(6)
-        UDBigBlind8.Value = blindsbig(7)
-        UDBigBlind9.Value = blindsbig(8)
-        UDBigBlind10.Value = blindsbig(9)
-        UDBigBlind11.Value = blindsbig(10)
-        UDBigBlind12.Value = blindsbig(11)
-        UDBigBlind13.Value = blindsbig(12)
-        UDBigBlind14.Value = blindsbig(13)
-        UDBigBlind15.Value = blindsbig(14)
-        UDBigBlind16.Value = blindsbig(15)
-        UDBigBlind17.Value = blindsbig(16)
-        UDBigBlind18.Value = blindsbig(17)
-        UDBigBlind19.Value = blindsbig(18)
-        UDBigBlind20.Value = blindsbig(19)
+        UDBigBlind1.Value = BlindsBig(0)
+        UDBigBlind2.Value = BlindsBig(1)
+        UDBigBlind3.Value = BlindsBig(2)
+        UDBigBlind4.Value = BlindsBig(3)
+        UDBigBlind5.Value = BlindsBig(4)
+        UDBigBlind6.Value = BlindsBig(5)
+        UDBigBlind7.Value = BlindsBig(6)
+        UDBigBlind8.Value = BlindsBig(7)
+        UDBigBlind9.Value = BlindsBig(8)
+        UDBigBlind10.Value = BlindsBig(9)
+        UDBigBlind11.Value = BlindsBig(10)
+        UDBigBlind12.Value = BlindsBig(11)
+        UDBigBlind13.Value = BlindsBig(12)
+        UDBigBlind14.Value = BlindsBig(13)
+        UDBigBlind15.Value = BlindsBig(14)
+        UDBigBlind16.Value = BlindsBig(15)
+        UDBigBlind17.Value = BlindsBig(16)
+        UDBigBlind18.Value = BlindsBig(17)
+        UDBigBlind19.Value = BlindsBig(18)
+        UDBigBlind20.Value = BlindsBig(19)
     End Sub
 
     ''' <summary>
@@ -109,7 +109,7 @@ Public Class FormBlinds
         BlindTime = UpDownBlindTime.Value
         FormMain.Timer1.Enabled = False
         FormMain.TimePeriod = TimeSpan.FromMinutes(BlindTime)
-        FormMain.timertext = blindtime.ToString + ":00"
+        FormMain.timertext = BlindTime.ToString + ":00"
     End Sub
 
     ''' <summary>
