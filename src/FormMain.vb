@@ -49,8 +49,8 @@ Public Class FormMain
 
         'Clean up TempDefault_Tournament.tmt file...
 
-        If File.Exists("\Program Files\Big Slick Mobile\TempDefault_Tournament.tmt") Then
-            Dim fi4 As New FileInfo("\Program Files\Big Slick Mobile\TempDefault_Tournament.tmt")
+        If File.Exists(TempDefault_INI_File) Then
+            Dim fi4 As New FileInfo(TempDefault_INI_File)
             If fi4.Attributes & 1 <> 0 Then
                 fi4.Attributes = FileAttributes.Normal
             End If
@@ -59,20 +59,20 @@ Public Class FormMain
 
 
         'see is theres a default tournament file
-        If File.Exists("\Program Files\Big Slick Mobile\Default_Tournament.tmt") = False Then
+        If File.Exists(Default_INI_File) = False Then
 
             ' This must run before the temp file is deleted below.
-            File.Copy("\Program Files\Big Slick Mobile\TempDefault_Tournament.tmt", "\Program Files\Big Slick Mobile\Default_Tournament.tmt", False)
+            File.Copy(TempDefault_INI_File, Default_INI_File, False)
         End If
 
 
-        If File.Exists("\Program Files\Big Slick Mobile\TempDefault_Tournament.tmt") Then
-            File.Delete("\Program Files\Big Slick Mobile\TempDefault_Tournament.tmt")
+        If File.Exists(TempDefault_INI_File) Then
+            File.Delete(TempDefault_INI_File)
         End If
 
 
         'Set the initial tournament file to the default
-        CurrentTournamentFile = "\Program Files\Big Slick Mobile\Default_Tournament.tmt"
+        CurrentTournamentFile = Default_INI_File
 
         Timer1.Enabled = False
         TimePeriod = TimeSpan.FromMinutes(CInt(BlindTime))

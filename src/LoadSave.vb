@@ -19,7 +19,7 @@ Public Class LoadSave
     End Sub
 
     Private Sub ButtonDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDefault.Click
-        FormMain.CurrentTournamentFile = "\Program Files\Big Slick Mobile\Default_Tournament.tmt"
+        FormMain.CurrentTournamentFile = Default_INI_File
         Me.TextBoxTmtFile.Text = System.IO.Path.GetFileName(FormMain.CurrentTournamentFile)
     End Sub
 
@@ -29,7 +29,7 @@ Public Class LoadSave
             Me.SaveFileDialog1.InitialDirectory = "\My Documents\Big Slick\"
             ' The bundled default path is not offered as the save name, so the dialog opens in the
             ' user folder rather than on the default file.
-            If FormMain.CurrentTournamentFile <> "\Program Files\Big Slick Mobile\Default_Tournament.tmt" Then Me.SaveFileDialog1.FileName = FormMain.CurrentTournamentFile
+            If FormMain.CurrentTournamentFile <> Default_INI_File Then Me.SaveFileDialog1.FileName = FormMain.CurrentTournamentFile
             ' Cancelling leaves the current file unchanged.
             If Me.SaveFileDialog1.ShowDialog = DialogResult.OK Then
                 FormMain.CurrentTournamentFile = Me.SaveFileDialog1.FileName
