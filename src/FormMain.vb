@@ -7,7 +7,7 @@ Imports Microsoft.WindowsCE.Forms
 Public Class FormMain
 
     Public startTime As Date
-    Public TimePeriod As TimeSpan = TimeSpan.FromMinutes(CInt(BlindTime))
+    Public TimePeriod As TimeSpan = TimeSpan.FromMinutes(BlindTime)
     Public timertext As String
     Public player As New Player
     Public Registered As Boolean = False
@@ -75,7 +75,7 @@ Public Class FormMain
         CurrentTournamentFile = Default_INI_File
 
         Timer1.Enabled = False
-        TimePeriod = TimeSpan.FromMinutes(CInt(BlindTime))
+        TimePeriod = TimeSpan.FromMinutes(BlindTime)
         timertext = BlindTime.ToString & ":00"
 
         'check registration
@@ -224,7 +224,7 @@ Public Class FormMain
             If CurrentLevel > 20 Then CurrentLevel = 20
             ' Restarting the clock here gives the new level its full BlindTime.
             startTime = Date.Now
-            TimePeriod = TimeSpan.FromMinutes(CInt(BlindTime))
+            TimePeriod = TimeSpan.FromMinutes(BlindTime)
             timertext = BlindTime.ToString & ":00"
 
             Timer1.Enabled = True
