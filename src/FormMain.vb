@@ -51,7 +51,7 @@ Public Class FormMain
 
         If File.Exists(TempDefault_INI_File) Then
             Dim fi4 As New FileInfo(TempDefault_INI_File)
-            If fi4.Attributes & 1 <> 0 Then
+            If (fi4.Attributes And FileAttributes.ReadOnly) <> 0 Then
                 fi4.Attributes = FileAttributes.Normal
             End If
             fi4 = Nothing
