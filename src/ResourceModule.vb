@@ -1,8 +1,7 @@
 Imports Nini.Config
 ''' <summary>
 ''' Reads and writes the system and tournament settings files through Nini's IniConfigSource and
-''' keeps the screen scale factors. All values live in module-level fields shared with the rest of
-''' the program.
+''' keeps the screen scale factors. The settings themselves live in DataUnit's Shared fields.
 ''' </summary>
 Module ResourceModule
     Public Const ProgramDir As String = "\Program Files\Big Slick Mobile\"
